@@ -1,0 +1,44 @@
+Imports MySql.Data.MySqlClient.MySqlConnection
+Imports MySql.Data.MySqlClient.MySqlDataAdapter
+Imports MySql.Data.MySqlClient.MySqlCommandBuilder
+Public Class Search_book
+    Private conn As MySql.Data.MySqlClient.MySqlConnection
+    Private builder As MySql.Data.MySqlClient.MySqlCommandBuilder
+    Private adpt As New MySql.Data.MySqlClient.MySqlDataAdapter
+    Private ds As New DataSet
+    Private s As String
+    Private Sub Search_book_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Opened once on Load and held open for all searches.
+        conn = New MySql.Data.MySqlClient.MySqlConnection("server=localhost;database=test;uid=root;password=;SSL Mode=None;pooling = false; convert zero datetime=True")
+
+        Try
+            conn.Open()
+
+        Catch ex As Exception
+            MsgBox("Please Connect Database")
+        End Try
+    End Sub
+
+    Private Sub Search_button_Click(sender As Object, e As EventArgs) Handles Search_button.Click
+
+        ' A new DataSet each search, because filling the old one would add to earlier rows.
+        ds = New DataSet()
+        s = "select * from ddbook where accession_number = @accession_number"
+
+        adpt = New MySql.Data.MySqlClient.MySqlDataAdapter(s, conn)
+        ' Typed text goes in as a parameter value, not as SQL text.
+        adpt.SelectCommand.Parameters.AddWithValue("@accession_number", TextBox1.Text)
+
+        adpt.Fill(ds, "ddbook")
+        DataGridView1.DataSource = ds
+        ' Must match the table name given to Fill.
+        DataGridView1.DataMember = ("ddbook")
+
+    End Sub
+
+    Private Sub Search_book_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' Main_Form was only hidden, so it is shown back in this form's place.
+        Main_Form.Location = Me.Location
+        Main_Form.Show()
+    End Sub
+End Class
