@@ -96,7 +96,7 @@ Public Class Form1
         classification_no.Items.Add(classification_no.Text)
 
 
-        For Each ctl As Object In Me.Controls
+        For Each ctl As Object In TableLayoutPanel1.Controls
             If TypeOf ctl Is ComboBox Then
                 ctl.Text = " "
             End If
