@@ -298,6 +298,7 @@ Partial Class Insert_Staff
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Insert_Staff"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Insert_Staff"
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()

@@ -97,6 +97,7 @@ Partial Class Search_book
         Me.Controls.Add(Me.Label13)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Search_book"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Search Book Record"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
