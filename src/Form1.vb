@@ -163,6 +163,8 @@ Public Class Form1
         author.AutoCompleteCustomSource = coll
     End Sub
     Private Sub author_KeyPress(sender As Object, e As KeyPressEventArgs) Handles author.KeyPress
+        ' Before Connect or after Disconnect there is nothing to read suggestions from.
+        If conn Is Nothing OrElse conn.State <> ConnectionState.Open Then Exit Sub
         author.AutoCompleteMode = AutoCompleteMode.SuggestAppend
         author.AutoCompleteSource = AutoCompleteSource.CustomSource
         coll = New AutoCompleteStringCollection()
@@ -170,8 +172,6 @@ Public Class Form1
         dr = cmd.ExecuteReader
         Do While dr.Read
             str1 = dr.GetString("author")
-            ' KeyPress fires before the typed key reaches Text, so the key is appended by hand.
-            str1 = String.Format("{0}{1}", author.Text, e.KeyChar.ToString)
             coll.Add(str1)
         Loop
         dr.Close()

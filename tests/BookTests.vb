@@ -85,22 +85,34 @@ Public Class BookTests
     End Sub
 
     <Fact>
-    Sub AuthorSuggestionsComeFromTheStoredAuthors()
+    Sub AuthorSuggestionsComeFromTheStoredAuthorsAndTypingWithoutAConnectionGoesOn()
         Dim first = StoreBook(NewKey()), second = StoreBook(NewKey())
         Run(Sub()
-                Dim form = OpenConnected()
+                Dim form As New Form1()
+                form.Show()
+                form.author.Text = "Au"
+                TypeKey(form, "t"c)
+                Assert.Empty(form.author.AutoCompleteCustomSource)
+                Assert.Empty(Click(form.Button3))
                 form.AutoCompleteText()
                 Dim authors = form.author.AutoCompleteCustomSource.Cast(Of String).ToList()
                 Assert.Contains(first(1), authors)
                 Assert.Contains(second(1), authors)
                 Assert.Equal(authors.Distinct().Count(), authors.Count)
 
-                form.author.Text = "Au"
-                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                    Invoke(form.author, {New KeyPressEventArgs("t"c)})
-                Assert.Contains("Aut", form.author.AutoCompleteCustomSource.Cast(Of String))
+                form.author.AutoCompleteCustomSource = New AutoCompleteStringCollection()
+                TypeKey(form, "t"c)
+                Assert.Equal(authors, form.author.AutoCompleteCustomSource.Cast(Of String))
+                Assert.Empty(Click(form.Button2))
+                TypeKey(form, "h"c)
                 form.Close()
             End Sub)
+    End Sub
+
+    ''' <summary>A key typed in the Author box, as the box raises it.</summary>
+    Private Sub TypeKey(form As Form1, key As Char)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(form.author, {New KeyPressEventArgs(key)})
     End Sub
 
     <Fact>
