@@ -108,12 +108,12 @@ Public Class Form1
         Dim newSize As Integer = Me.Size.Height * Me.Size.Width
 
         Dim scale As Double
-        ' lastFormSize starts at 0, so the first Resize always enlarges; each event compounds,
-        ' e.g. 13.8 × 1.02 = 14.076.
-        If newSize > lastFormSize Then
-            scale = 1.02
+        ' lastFormSize starts at 0, so the first Resize only records the area; later ones scale
+        ' the fonts by the square root of the change in area.
+        If lastFormSize > 0 Then
+            scale = Math.Sqrt(newSize / lastFormSize)
         Else
-            scale = 0.98
+            scale = 1
         End If
         For Each ctl As Control In TableLayoutPanel1.Controls
             ctl.Font = New Font("Microsoft Sans Serif", CSng(ctl.Font.Size * scale), ctl.Font.Style)

@@ -5,8 +5,8 @@ Public Class Insert_Staff
     Dim dr As MySqlDataReader
     Dim conn As MySqlConnection
     ''' <summary>
-    ''' Window area from the previous Resize. It starts at 0, so the first Resize always counts as
-    ''' growth.
+    ''' Window area from the previous Resize. It starts at 0, so the first Resize only records the
+    ''' area.
     ''' </summary>
     Dim lastFormSize As Integer
     ''' <summary>
@@ -94,12 +94,12 @@ Public Class Insert_Staff
     Private Sub Insert_Staff_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         Dim transammount As Double
         Dim currentFormSize As Integer = Me.Size.Height * Me.Size.Width
-        ' Equal area counts as shrinking. Steps compound: two growths turn 15.75 into 15.75 × 1.02
-        ' × 1.02 ≈ 16.39.
-        If currentFormSize > lastFormSize Then
-            transammount = 1.02
+        ' Fonts follow the square root of the change in area: two steps from area A to B to C
+        ' give √(C / A), as one step would.
+        If lastFormSize > 0 Then
+            transammount = Math.Sqrt(currentFormSize / lastFormSize)
         Else
-            transammount = 0.98
+            transammount = 1
         End If
         For Each c As Control In TableLayoutPanel1.Controls
             Dim newsize As Single = c.Font.Size * transammount

@@ -1,6 +1,6 @@
 Public Class Main_Form
     ''' <summary>
-    ''' Starts at 0, so the first Resize always counts as growth.
+    ''' Starts at 0, so the first Resize only records the area.
     ''' </summary>
     Dim lastFormSize As Integer
     Private Sub Insert_Button_Click(sender As Object, e As EventArgs) Handles Insert_book_Button.Click
@@ -22,19 +22,18 @@ Public Class Main_Form
     End Sub
 
     Private Sub Main_Form_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        ' Area, not width or height, is compared, so a resize that keeps the same area takes the
-        ' shrink branch.
+        ' Fonts follow the square root of the change in area, so they scale with the window's
+        ' width and height, however many Resize events a drag fires.
         Dim currentSize As Integer = Me.Size.Height * Me.Size.Width
         Dim scaleFactor As Double
 
-        If currentSize > lastFormSize Then
-            scaleFactor = 1.02 ' Increase font size by 2% when the form is enlarged
+        If lastFormSize > 0 Then
+            scaleFactor = Math.Sqrt(currentSize / lastFormSize)
         Else
-            scaleFactor = 0.98 ' Decrease font size by 2% when the form is reduced
+            scaleFactor = 1
         End If
 
-        ' Steps compound: ten enlarging events give about 1.22 times the size. Label13 sits
-        ' outside the panel and keeps its size.
+        ' Label13 sits outside the panel and keeps its size.
         For Each ctl As Control In TableLayoutPanel1.Controls
             Dim newFontSize As Single = CSng(ctl.Font.Size * scaleFactor)
             ctl.Font = New Font("Microsoft Sans Serif", newFontSize, ctl.Font.Style)

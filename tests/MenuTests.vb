@@ -47,7 +47,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Sub ResizeScalesThePanelFontsUpWhenTheAreaGrowsAndDownOtherwise()
+    Sub ResizeScalesThePanelFontsWithTheWindowHoweverManyStepsItTakes()
         Run(Sub()
                 Dim menu As New Main_Form()
                 ScalesFonts(menu, menu.TableLayoutPanel1)
@@ -59,15 +59,22 @@ Public Class MenuTests
             End Sub)
     End Sub
 
+    ''' <summary>Drags the window 100 pixels larger in ten steps, then back in one.</summary>
     Private Sub ScalesFonts(form As Form, ParamArray panels() As TableLayoutPanel)
         form.Show()
         Dim controls = panels.SelectMany(Function(p) p.Controls.Cast(Of Control)).ToList()
-        For Each change In {(100, 1.02), (-60, 0.98)}
-            Dim before = controls.Select(Function(c) c.Font.Size).ToList()
-            form.Size = New Size(form.Width + change.Item1, form.Height + change.Item1)
-            For i = 0 To controls.Count - 1
-                Assert.Equal(before(i) * change.Item2, controls(i).Font.Size, 2)
-            Next
+        Dim before = controls.Select(Function(c) c.Font.Size).ToList()
+        Dim start = form.Size
+        For i = 1 To 10
+            form.Size = New Size(start.Width + 10 * i, start.Height + 10 * i)
+        Next
+        Dim linear = Math.Sqrt(form.Width * form.Height / (start.Width * start.Height))
+        For i = 0 To controls.Count - 1
+            Assert.Equal(before(i) * linear, controls(i).Font.Size, 2)
+        Next
+        form.Size = start
+        For i = 0 To controls.Count - 1
+            Assert.Equal(before(i), controls(i).Font.Size, 2)
         Next
         form.Dispose()
     End Sub
