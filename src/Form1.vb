@@ -8,7 +8,8 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Button1, Button2 and the author lookups all use this connection, so Connect has to be
-        ' clicked first.
+        ' clicked first. A connection from an earlier Connect is closed before it is replaced.
+        If conn IsNot Nothing Then conn.Close()
         conn = New MySqlConnection("server=localhost;database=test;uid=root;password=;SSL Mode=None")
 
         Try
@@ -81,9 +82,9 @@ Public Class Form1
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error:" & ex.GetType.ToString)
+            Exit Sub
         End Try
-        ' These run whether or not the insert succeeded, and values already in a list are added
-        ' again.
+        ' These run only when the insert succeeded; values already in a list are added again.
         accession_number.Items.Add(accession_number.Text)
         author.Items.Add(author.Text)
         title.Items.Add(title.Text)
@@ -98,7 +99,7 @@ Public Class Form1
 
         For Each ctl As Object In TableLayoutPanel1.Controls
             If TypeOf ctl Is ComboBox Then
-                ctl.Text = " "
+                ctl.Text = ""
             End If
         Next
     End Sub

@@ -13,6 +13,7 @@ Public Class Insert_Staff
     ''' Items are appended and never cleared, so clicking again lists every value a second time.
     ''' </summary>
     Private Sub Connect_Button_Click(sender As Object, e As EventArgs) Handles Connect_Button.Click
+        If conn IsNot Nothing Then conn.Close()
         conn = New MySqlConnection() With {
     .ConnectionString = "server=localhost;database=test;uid=root;password=;SSL Mode=None"}
 
@@ -68,19 +69,20 @@ Public Class Insert_Staff
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error:" & ex.GetType.ToString)
+            Exit Sub
         End Try
 
-        ' Runs whether or not the insert succeeded, because the catch does not leave the method.
+        ' Runs only when the insert succeeded: the catch leaves the method.
         staff_combo.Items.Add(staff_combo.Text)
         name_combo.Items.Add(name_combo.Text)
         department_combo.Items.Add(department_combo.Text)
         mobile_combo.Items.Add(mobile_combo.Text)
         history_combo.Items.Add(history_combo.Text)
 
-        ' Each combo is left holding a single space, not empty text.
+        ' Each combo is emptied for the next record.
         For Each c As Object In TableLayoutPanel1.Controls
             If TypeOf c Is ComboBox Then
-                c.Text = " "
+                c.Text = ""
             End If
         Next
     End Sub

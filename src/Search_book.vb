@@ -8,7 +8,7 @@ Public Class Search_book
     Private ds As New DataSet
     Private s As String
     Private Sub Search_book_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Opened once on Load and held open for all searches.
+        ' Opened once on Load and held open for all searches, until the form closes.
         conn = New MySql.Data.MySqlClient.MySqlConnection("server=localhost;database=test;uid=root;password=;SSL Mode=None;pooling = false; convert zero datetime=True")
 
         Try
@@ -40,5 +40,6 @@ Public Class Search_book
         ' Main_Form was only hidden, so it is shown back in this form's place.
         Main_Form.Location = Me.Location
         Main_Form.Show()
+        conn.Close()
     End Sub
 End Class

@@ -57,7 +57,7 @@ Public Class BookTests
                 Assert.Equal({typed(8), typed(9)}, {CStr(row("cost")), CStr(row("classification_no"))})
                 For i = 0 To boxes.Length - 1
                     Assert.Contains(typed(i), boxes(i).Items.Cast(Of String))
-                    Assert.Equal(" ", boxes(i).Text)
+                    Assert.Equal("", boxes(i).Text)
                 Next
 
                 form.accession_number.Text = "A" & key

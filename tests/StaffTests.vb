@@ -45,7 +45,7 @@ Public Class StaffTests
                 Assert.Equal(staff, row.ItemArray.Select(Function(v) CStr(v)))
                 For i = 0 To 4
                     Assert.Contains(staff(i), Boxes(form)(i).Items.Cast(Of String))
-                    Assert.Equal(" ", Boxes(form)(i).Text)
+                    Assert.Equal("", Boxes(form)(i).Text)
                 Next
 
                 form.staff_combo.Text = staff(0)
