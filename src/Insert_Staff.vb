@@ -94,21 +94,21 @@ Public Class Insert_Staff
     End Sub
 
     Private Sub Insert_Staff_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        Dim transammount As Double
+        Dim scaleFactor As Double
         Dim currentFormSize As Integer = Me.Size.Height * Me.Size.Width
         ' Fonts follow the square root of the change in area: two steps from area A to B to C
         ' give √(C / A), as one step would.
         If lastFormSize > 0 Then
-            transammount = Math.Sqrt(currentFormSize / lastFormSize)
+            scaleFactor = Math.Sqrt(currentFormSize / lastFormSize)
         Else
-            transammount = 1
+            scaleFactor = 1
         End If
         For Each c As Control In TableLayoutPanel1.Controls
-            Dim newsize As Single = c.Font.Size * transammount
+            Dim newsize As Single = c.Font.Size * scaleFactor
             c.Font = New Font("Microsoft Sans Serif", newsize, c.Font.Style)
         Next
         For Each c As Control In TableLayoutPanel2.Controls
-            Dim newsize As Single = c.Font.Size * transammount
+            Dim newsize As Single = c.Font.Size * scaleFactor
             c.Font = New Font(" Times New Roman ", newsize, c.Font.Style)
         Next
 
