@@ -3,13 +3,13 @@ Public Class Main_Form
     ''' Starts at 0, so the first Resize only records the area.
     ''' </summary>
     Dim lastFormSize As Integer
-    Private Sub Insert_Button_Click(sender As Object, e As EventArgs) Handles Insert_book_Button.Click
+    Private Sub Insert_book_Button_Click(sender As Object, e As EventArgs) Handles Insert_book_Button.Click
         Form1.Location = Me.Location
         Form1.Show()
         Me.Hide()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Search_Button.Click
+    Private Sub Search_Button_Click(sender As Object, e As EventArgs) Handles Search_Button.Click
         Search_book.Location = Me.Location
         Search_book.Show()
         Me.Hide()
@@ -35,7 +35,7 @@ Public Class Main_Form
 
         ' Label13 sits outside the panel and keeps its size.
         For Each ctl As Control In TableLayoutPanel1.Controls
-            Dim newFontSize As Single = CSng(ctl.Font.Size * scaleFactor)
+            Dim newFontSize As Single = ctl.Font.Size * scaleFactor
             ctl.Font = New Font("Microsoft Sans Serif", newFontSize, ctl.Font.Style)
         Next
 
