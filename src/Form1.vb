@@ -149,7 +149,6 @@ Public Class Form1
 
     End Sub
     Private coll As AutoCompleteStringCollection
-    Dim str1 As String
     Sub AutoCompleteText()
         author.AutoCompleteMode = AutoCompleteMode.SuggestAppend
         author.AutoCompleteSource = AutoCompleteSource.CustomSource
@@ -157,8 +156,7 @@ Public Class Form1
         cmd = New MySqlCommand(" SELECT DISTINCT AUTHOR FROM ddbook ", conn)
         dr = cmd.ExecuteReader
         Do While dr.Read
-            str1 = dr.GetString("author")
-            coll.Add(str1)
+            coll.Add(dr.GetString("author"))
         Loop
         dr.Close()
         author.AutoCompleteCustomSource = coll
@@ -172,8 +170,7 @@ Public Class Form1
         cmd = New MySqlCommand(" SELECT DISTINCT AUTHOR FROM ddbook ", conn)
         dr = cmd.ExecuteReader
         Do While dr.Read
-            str1 = dr.GetString("author")
-            coll.Add(str1)
+            coll.Add(dr.GetString("author"))
         Loop
         dr.Close()
         author.AutoCompleteCustomSource = coll
