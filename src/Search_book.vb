@@ -1,15 +1,11 @@
-Imports MySql.Data.MySqlClient.MySqlConnection
-Imports MySql.Data.MySqlClient.MySqlDataAdapter
-Imports MySql.Data.MySqlClient.MySqlCommandBuilder
+Imports MySql.Data.MySqlClient
 Public Class Search_book
-    Private conn As MySql.Data.MySqlClient.MySqlConnection
-    Private builder As MySql.Data.MySqlClient.MySqlCommandBuilder
-    Private adpt As New MySql.Data.MySqlClient.MySqlDataAdapter
+    Private conn As MySqlConnection
+    Private adpt As New MySqlDataAdapter
     Private ds As New DataSet
-    Private s As String
     Private Sub Search_book_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Opened once on Load and held open for all searches, until the form closes.
-        conn = New MySql.Data.MySqlClient.MySqlConnection("server=localhost;database=test;uid=root;password=;SSL Mode=None;pooling = false; convert zero datetime=True")
+        conn = New MySqlConnection("server=localhost;database=test;uid=root;password=;SSL Mode=None;pooling = false; convert zero datetime=True")
 
         Try
             conn.Open()
@@ -23,16 +19,14 @@ Public Class Search_book
 
         ' A new DataSet each search, because filling the old one would add to earlier rows.
         ds = New DataSet()
-        s = "select * from ddbook where accession_number = @accession_number"
-
-        adpt = New MySql.Data.MySqlClient.MySqlDataAdapter(s, conn)
+        adpt = New MySqlDataAdapter("select * from ddbook where accession_number = @accession_number", conn)
         ' Typed text goes in as a parameter value, not as SQL text.
         adpt.SelectCommand.Parameters.AddWithValue("@accession_number", TextBox1.Text)
 
         adpt.Fill(ds, "ddbook")
         DataGridView1.DataSource = ds
         ' Must match the table name given to Fill.
-        DataGridView1.DataMember = ("ddbook")
+        DataGridView1.DataMember = "ddbook"
 
     End Sub
 
